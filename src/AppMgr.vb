@@ -1,0 +1,4 @@
+'Plain window; no control of the menu opens it yet.
+Public Class AppMgr
+    Inherits System.Windows.Forms.Form
+End Class
