@@ -72,7 +72,7 @@ Public Class Start
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mypath = My.Application.Info.DirectoryPath.ToString
-        appspath = mylolpath + ("managerfiles\applications\")
+        appspath = mypath + ("\managerfiles\applications\")
         ' If no "apps" folder sits beside the running executable, Dialog1 opens modally and Load
         ' waits until it closes, so the menu appears only after the dialog is dismissed.
         If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath.ToString + ("\apps\")) Then
@@ -126,9 +126,8 @@ Public Class Start
     End Sub
 
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ' Rebuilds appspath from mylolpath before launching, so this button uses whatever
-        ' mylolpath holds at click time.
-        appspath = mylolpath + ("managerfiles\applications\")
+        ' Rebuilds appspath from the program's folder (mypath) before launching.
+        appspath = mypath + ("\managerfiles\applications\")
         Shell(appspath + ("\7-ZipPortable\App\7-Zip\7zFM.exe"), AppWinStyle.NormalFocus)
 
     End Sub
