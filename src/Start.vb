@@ -5,7 +5,7 @@
 Public Class Start
 
     '//Declare Variables
-    Dim mylolpath
+    Dim cardpath
     Dim mypath
     Dim appspath
 
@@ -43,8 +43,8 @@ Public Class Start
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The folder holding this executable is what Explorer opens.
-        mylolpath = My.Application.Info.DirectoryPath.ToString
-        Shell("explorer.exe " + mylolpath, AppWinStyle.NormalFocus)
+        cardpath = My.Application.Info.DirectoryPath.ToString
+        Shell("explorer.exe " + cardpath, AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
