@@ -70,7 +70,7 @@ Public Class Start
         Label2.Text = "Status: Idle"
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mypath = My.Application.Info.DirectoryPath.ToString
         appspath = mypath + ("\managerfiles\applications\")
         ' If no "apps" folder sits beside the running executable, Dialog1 opens modally and Load
@@ -146,7 +146,7 @@ Public Class Start
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ' Uses appspath as last assigned in Form1_Load or Button6_Click_1, because it is not
+        ' Uses appspath as last assigned in Start_Load or Button6_Click_1, because it is not
         ' recomputed here.
         Shell(appspath + ("\Notepad2\notepad2.exe"), AppWinStyle.NormalFocus)
     End Sub
@@ -190,7 +190,7 @@ Public Class Start
     End Sub
 
     Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' Uses appspath as last assigned in Form1_Load or Button6_Click_1, because it is not
+        ' Uses appspath as last assigned in Start_Load or Button6_Click_1, because it is not
         ' recomputed here.
         Shell(appspath + ("\appmgr.exe"), AppWinStyle.NormalFocus)
     End Sub
