@@ -43,7 +43,7 @@ Public Class Start
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The folder holding this executable is what Explorer opens.
-        cardpath = My.Application.Info.DirectoryPath.ToString
+        cardpath = My.Application.Info.DirectoryPath
         Shell("explorer.exe " + cardpath, AppWinStyle.NormalFocus)
     End Sub
 
@@ -71,11 +71,11 @@ Public Class Start
     End Sub
 
     Private Sub Start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        mypath = My.Application.Info.DirectoryPath.ToString
-        appspath = mypath + ("\managerfiles\applications\")
+        mypath = My.Application.Info.DirectoryPath
+        appspath = mypath + "\managerfiles\applications\"
         ' If no "apps" folder sits beside the running executable, Dialog1 opens modally and Load
         ' waits until it closes, so the menu appears only after the dialog is dismissed.
-        If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath.ToString + ("\apps\")) Then
+        If Not My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath + "\apps\") Then
             Dialog1.ShowDialog()
         End If
     End Sub
@@ -127,8 +127,8 @@ Public Class Start
 
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Rebuilds appspath from the program's folder (mypath) before launching.
-        appspath = mypath + ("\managerfiles\applications\")
-        Shell(appspath + ("\7-ZipPortable\App\7-Zip\7zFM.exe"), AppWinStyle.NormalFocus)
+        appspath = mypath + "\managerfiles\applications\"
+        Shell(appspath + "\7-ZipPortable\App\7-Zip\7zFM.exe", AppWinStyle.NormalFocus)
 
     End Sub
 
@@ -148,7 +148,7 @@ Public Class Start
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' Uses appspath as last assigned in Start_Load or Button6_Click_1, because it is not
         ' recomputed here.
-        Shell(appspath + ("\Notepad2\notepad2.exe"), AppWinStyle.NormalFocus)
+        Shell(appspath + "\Notepad2\notepad2.exe", AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub Button8_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.MouseEnter
@@ -192,7 +192,7 @@ Public Class Start
     Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' Uses appspath as last assigned in Start_Load or Button6_Click_1, because it is not
         ' recomputed here.
-        Shell(appspath + ("\appmgr.exe"), AppWinStyle.NormalFocus)
+        Shell(appspath + "\appmgr.exe", AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub Button9_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.MouseEnter
