@@ -82,7 +82,7 @@ Partial Class Start
         'Button9
         '
         Me.Button9.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button9.Image = My.Resources.Resources.Application_iconlol
+        Me.Button9.Image = My.Resources.Resources.Application_icon
         Me.Button9.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button9.Location = New System.Drawing.Point(3, 33)
         Me.Button9.Name = "Button9"

@@ -14,9 +14,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property Application_iconlol() As Global.System.Drawing.Bitmap
+        Friend ReadOnly Property Application_icon() As Global.System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("Application_iconlol"), Global.System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Application_icon"), Global.System.Drawing.Bitmap)
             End Get
         End Property
 
